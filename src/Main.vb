@@ -1,24 +1,24 @@
-Imports System.Data.OleDb
+Imports System.Data.Odbc
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents DataSet As DebtCollectionManager.DatabaseDataSet
     Friend WithEvents ComboBoxCompany As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBoxCustomer As System.Windows.Forms.ComboBox
-    Friend WithEvents DataAdapterCompany As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents DataAdapterCustomer As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents DataAdapterCompany As System.Data.Odbc.OdbcDataAdapter
+    Friend WithEvents DataAdapterCustomer As System.Data.Odbc.OdbcDataAdapter
     Friend WithEvents ActionRequired As System.Windows.Forms.TabPage
     Friend WithEvents CallLog As System.Windows.Forms.TabPage
     Friend WithEvents BindingSourcePayment As System.Windows.Forms.BindingSource
-    Friend WithEvents DataAdapterPayment As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents DataAdapterPayment As System.Data.Odbc.OdbcDataAdapter
     Friend WithEvents BindingSourceInvoices As System.Windows.Forms.BindingSource
     Friend WithEvents BindingSourceCalllog As System.Windows.Forms.BindingSource
     Friend WithEvents BindingSourceAction As System.Windows.Forms.BindingSource
     Friend WithEvents BindingSourceItems As System.Windows.Forms.BindingSource
-    Friend WithEvents DataAdapterInvoice As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents DataAdapterCallLog As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents DataAdapterActionRequired As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents DataAdapterItem As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents DataAdapterInvoice As System.Data.Odbc.OdbcDataAdapter
+    Friend WithEvents DataAdapterCallLog As System.Data.Odbc.OdbcDataAdapter
+    Friend WithEvents DataAdapterActionRequired As System.Data.Odbc.OdbcDataAdapter
+    Friend WithEvents DataAdapterItem As System.Data.Odbc.OdbcDataAdapter
     Friend WithEvents ToolStripButtonView As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButtonPay As System.Windows.Forms.ToolStripButton
     Friend WithEvents Balance As System.Windows.Forms.TextBox
@@ -114,12 +114,12 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub Main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         UpdateDatabase()
         Process.Start("http://www.vendor.example")
     End Sub
 
-    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DataSet.Clear()
         DataAdapterCompany.Fill(DataSet.Company)
         DataSet.ActionRequired.Clear()
@@ -273,4 +273,35 @@ Partial Public Class Main
             MsgBox("Please Select a Company")
         End Try
     End Sub
+
+    Private Sub DataAdapter_RowUpdated(ByVal sender As Object, ByVal e As System.Data.Odbc.OdbcRowUpdatedEventArgs) Handles DataAdapterCompany.RowUpdated, DataAdapterCustomer.RowUpdated, DataAdapterPayment.RowUpdated, DataAdapterInvoice.RowUpdated, DataAdapterCallLog.RowUpdated, DataAdapterActionRequired.RowUpdated, DataAdapterItem.RowUpdated
+        ' A saved new row takes the key the database gave it, so reloading by that key finds it.
+        ' An unsaved row that holds the same key in the table moves to the negative of it until its
+        ' own insert.
+        If e.StatementType = StatementType.Insert And e.Status = UpdateStatus.Continue Then
+            Dim Key As Integer = New OdbcCommand("SELECT last_insert_rowid()", e.Command.Connection).ExecuteScalar()
+            Dim Other As DataRow = e.Row.Table.Rows.Find(Key)
+            If Not Other Is Nothing AndAlso Not Other Is e.Row Then Other.Item(0) = -Key
+            e.Row.Item(0) = Key
+        End If
+    End Sub
+
+    Private Sub ButtonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
+        PrintMe(ShownGrid(), TabControl1.SelectedTab.Text, ShownGrid().AllowUserToAddRows)
+    End Sub
+
+    Private Sub ButtonExportText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExportText.Click
+        ExportToText(ShownGrid(), ",")
+    End Sub
+
+    Private Sub ButtonExportExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExportExcel.Click
+        ExportToExcel(ShownGrid())
+    End Sub
+
+    ''' <summary>
+    ''' Returns the grid on the tab page that is showing.
+    ''' </summary>
+    Function ShownGrid() As DataGridView
+        Return TabControl1.SelectedTab.Controls.OfType(Of DataGridView)().First()
+    End Function
 End Class

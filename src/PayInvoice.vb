@@ -7,10 +7,10 @@ Public Class PayInvoice
             If Not IsDBNull(.Item(0)) Then
                 PaymentDate.Text = My.Computer.Clock.LocalTime.Date.ToShortDateString
             End If
-            If Not IsDBNull(.Item(1)) Then
+            If Not IsDBNull(.Item(3)) Then
                 DueDate.Text = CStr(.Item(3))
             End If
-            If Not IsDBNull(.Item(4)) Then
+            If Not IsDBNull(.Item(1)) Then
                 CustomerNum.Text = CStr(.Item(1))
             End If
         End With

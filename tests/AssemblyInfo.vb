@@ -1,0 +1,1 @@
+<Assembly: NUnit.Framework.Apartment(Threading.ApartmentState.STA)>

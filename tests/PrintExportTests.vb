@@ -1,0 +1,113 @@
+Imports System.Text.RegularExpressions
+Imports System.Xml.Linq
+
+''' <summary>
+''' Printing and exporting the grid of the tab that is showing, printing the invoice form, and the
+''' paging of DataTools.PrintMe. Printing goes to the PDF queue of stubs/printer.sh.
+''' </summary>
+Public Class PrintExportTests
+    Inherits ProgramTest
+
+    <Test>
+    Public Sub PrintPrintsTheShownGrid()
+        AddSampleData()
+        Dim Main = ShowMain("Acme", "Alice")
+        Main.TabControl1.SelectedTab = Main.Items
+        Answer(Accept, Accept)
+        Dim Pages = Printed(Sub() Main.ButtonPrint.PerformClick())
+        Assert.That(Pages(0), Does.Contain("Items").And.Contains("Description").And.Contains("Widget"))
+    End Sub
+
+    <Test>
+    Public Sub PrintMeGoesOnFromPageToPage()
+        Dim Report As New Form
+        Dim Grid As New DataGridView With {.Dock = DockStyle.Fill}
+        Grid.Columns.Add("Name", "Name")
+        For Number = 1 To 60
+            Grid.Rows.Add("Row" & Number)
+        Next
+        Report.Controls.Add(Grid)
+        Report.Show()
+        ' Mono's renderer places printed text at a point per unit where lines take a hundredth of
+        ' an inch, so text below 72% of the page is lost; a bottom margin of three inches keeps the
+        ' report's text on the page.
+        Answer(Sub(PageSetup)
+                   Dim Bottom = PageSetup.Controls.Find("textbox_bottom", True).Single()
+                   Bottom.Text = CStr(CDbl(Bottom.Text) * 3)
+                   PageSetup.AcceptButton.PerformClick()
+               End Sub, Accept)
+        Dim Pages = Printed(Sub() DebtCollectionManager.DataTools.PrintMe(Grid, "Report", True))
+        Dim Rows = Pages.Select(Function(Page) Regex.Matches(Page, "Row(\d+)").Cast(Of Match)().Select(Function(Found) CInt(Found.Groups(1).Value)).ToList()).ToList()
+        Assert.That(Rows.Where(Function(Page) Page.Count > 0).Count(), [Is].GreaterThan(1))
+        Assert.That(Rows.SelectMany(Function(Page) Page), [Is].EqualTo(Enumerable.Range(1, 60)))
+        Assert.That(DebtCollectionManager.DataTools.Record, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub ExportToTextWritesTheHeaderAndARowPerLine()
+        AddSampleData()
+        Dim Main = ShowMain("Acme", "Alice")
+        Main.TabControl1.SelectedTab = Main.Items
+        Answer(SaveAs(Path.GetFullPath("items.txt")))
+        Main.ButtonExportText.PerformClick()
+        Assert.That(File.ReadAllLines("items.txt"), [Is].EqualTo({"ItemNum,Description,Quantity,Cost,Price", "1,Widget,3,2,5"}))
+    End Sub
+
+    <Test>
+    Public Sub ExportToTextCancelledWritesNothing()
+        AddSampleData()
+        Dim Main = ShowMain("Acme", "Alice")
+        Answer(Cancel)
+        Main.ButtonExportText.PerformClick()
+        Assert.That(Directory.GetFiles(".", "*.txt"), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub ExportToExcelWritesAWorkbookOfTheGrid()
+        AddSampleData()
+        Dim Main = ShowMain("Acme", "Alice")
+        Main.TabControl1.SelectedTab = Main.Items
+        Answer(SaveAs(Path.GetFullPath("items.xls")))
+        Main.ButtonExportExcel.PerformClick()
+        Dim ss As XNamespace = "urn:schemas-microsoft-com:office:spreadsheet"
+        Dim Sheets = XDocument.Load("items.xls").Descendants(ss + "Worksheet").ToList()
+        Assert.That(Sheets.Select(Function(Sheet) Sheet.Attribute(ss + "Name").Value), [Is].EqualTo({"Data"}))
+        Dim Rows = Sheets(0).Descendants(ss + "Row").Select(Function(Row) Row.Elements(ss + "Cell").Select(Function(Cell) Cell.Value).ToArray()).ToArray()
+        Assert.That(Rows, [Is].EqualTo({New String() {"ItemNum", "Description", "Quantity", "Cost", "Price"}, New String() {"1", "Widget", "3", "2", "5"}}))
+        Assert.That(Sheets(0).Descendants(ss + "Row").First().Elements().All(Function(Cell) Cell.Attribute(ss + "StyleID")?.Value = "Bold"))
+    End Sub
+
+    <Test>
+    Public Sub InvoicePrintRunsPrintFormThroughItsDialogs()
+        ' Alt+Print Screen puts no picture on the clipboard here, so with anything else on it the
+        ' form's picture is missing when the page prints and PrintForm ends in its own error path.
+        AddSampleData()
+        Dim Main = ShowMain("Acme", "Alice")
+        Main.DataGridViewInvoice.CurrentCell = Main.DataGridViewInvoice.Rows(1).Cells(0)
+        Main.ToolStripButtonView.PerformClick()
+        Clipboard.SetText("Invoice")
+        Answer(Accept, Accept)
+        Forms.Invoice.ButtonPrint.PerformClick()
+        Assert.That(Messages.Single(), Does.StartWith("System.ArgumentNullException"))
+    End Sub
+
+    ''' <summary>
+    ''' Runs Print and returns the text of each page of the PDF that the PDF queue makes of it.
+    ''' </summary>
+    Private Function Printed(ByVal Print As Action) As String()
+        Dim Folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Before = If(Directory.Exists(Folder), Directory.GetFiles(Folder), New String() {})
+        Print()
+        Dim Watch = Stopwatch.StartNew()
+        Dim Pdf As String = Nothing
+        Do While Pdf Is Nothing AndAlso Watch.Elapsed.TotalSeconds < 60
+            Threading.Thread.Sleep(500)
+            If Directory.Exists(Folder) Then Pdf = Directory.GetFiles(Folder).Except(Before).FirstOrDefault()
+        Loop
+        Assert.That(Pdf, [Is].Not.Null, "no PDF from the PDF queue")
+        WaitForFile(Pdf)
+        Using Reader = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return Reader.StandardOutput.ReadToEnd().Split(ChrW(12))
+        End Using
+    End Function
+End Class
