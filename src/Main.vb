@@ -287,7 +287,9 @@ Partial Public Class Main
     End Sub
 
     Private Sub ButtonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
-        PrintMe(ShownGrid(), TabControl1.SelectedTab.Text, ShownGrid().AllowUserToAddRows)
+        ' A grid without the new-row line has no last row to leave out.
+        Dim Grid As DataGridView = ShownGrid()
+        PrintMe(Grid, TabControl1.SelectedTab.Text, Grid.AllowUserToAddRows)
     End Sub
 
     Private Sub ButtonExportText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExportText.Click
