@@ -22,7 +22,7 @@ Public Class PrintExportTests
     Public Sub PrintMeGoesOnFromPageToPage()
         Dim Report As New Form
         Dim Grid As New DataGridView With {.Dock = DockStyle.Fill}
-        Grid.Columns.Add("Name", "Name")
+        Grid.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "Name", .HeaderText = "Name", .CellTemplate = New NewRowLineCell})
         For Number = 1 To 60
             Grid.Rows.Add("Row" & Number)
         Next
@@ -40,6 +40,7 @@ Public Class PrintExportTests
         Dim Rows = Pages.Select(Function(Page) Regex.Matches(Page, "Row(\d+)").Cast(Of Match)().Select(Function(Found) CInt(Found.Groups(1).Value)).ToList()).ToList()
         Assert.That(Rows.Where(Function(Page) Page.Count > 0).Count(), [Is].GreaterThan(1))
         Assert.That(Rows.SelectMany(Function(Page) Page), [Is].EqualTo(Enumerable.Range(1, 60)))
+        Assert.That(Pages, Has.None.Contains("NewRowLine"))
         Assert.That(DebtCollectionManager.DataTools.Record, [Is].EqualTo(0))
     End Sub
 
@@ -90,6 +91,19 @@ Public Class PrintExportTests
         Forms.Invoice.ButtonPrint.PerformClick()
         Assert.That(Messages.Single(), Does.StartWith("System.ArgumentNullException"))
     End Sub
+
+    ''' <summary>
+    ''' A cell that shows "NewRowLine" on the grid's new-row line, so a report that prints that line shows it.
+    ''' </summary>
+    Private Class NewRowLineCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides ReadOnly Property DefaultNewRowValue As Object
+            Get
+                Return "NewRowLine"
+            End Get
+        End Property
+    End Class
 
     ''' <summary>
     ''' Runs Print and returns the text of each page of the PDF that the PDF queue makes of it.
