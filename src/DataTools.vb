@@ -151,7 +151,7 @@ Module DataTools
 
       Ymargin = Ymargin + ColTwipY
 
-      If Ymargin >= pageHeight Then
+      If Ymargin >= pageHeight AndAlso Record < Grid.Rows.Count - (1 + oRW) Then
         'Now print the Page Break columns
         Dim LastColTwipY As Integer
         Dim ColNo As Integer

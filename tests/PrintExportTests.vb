@@ -45,6 +45,36 @@ Public Class PrintExportTests
     End Sub
 
     <Test>
+    Public Sub PrintMeEndsOnThePageThatTheLastRowFills()
+        Dim Report As New Form
+        Dim Grid As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False}
+        Grid.Columns.Add("Name", "Name")
+        Grid.Rows.Add("Row1")
+        Report.Controls.Add(Grid)
+        Report.Show()
+        Dim Count As Integer
+        Answer(Sub(PageSetup)
+                   Dim Bottom = PageSetup.Controls.Find("textbox_bottom", True).Single()
+                   Bottom.Text = CStr(CDbl(Bottom.Text) * 3)
+                   PageSetup.AcceptButton.PerformClick()
+                   ' PrintPage ends a page once a row reaches the page height; the title, its 50 units and
+                   ' the header row come first. Two pages of rows make the last row fill the second page.
+                   With DebtCollectionManager.DataTools.PageSetupDialog1.PageSettings
+                       Dim Height = Grid.Rows(0).Height
+                       Count = 2 * CInt(Math.Ceiling((.PaperSize.Height - .Margins.Bottom - 2 * .Margins.Top - 50 - Height) / Height))
+                   End With
+                   For Number = 2 To Count
+                       Grid.Rows.Add("Row" & Number)
+                   Next
+               End Sub, Accept)
+        Dim Pages = Printed(Sub() DebtCollectionManager.DataTools.PrintMe(Grid, "Report", Grid.AllowUserToAddRows))
+        Dim Rows = Pages.Select(Function(Page) Regex.Matches(Page, "Row(\d+)").Cast(Of Match)().Select(Function(Found) CInt(Found.Groups(1).Value)).ToList()).ToList()
+        Assert.That(Pages.Where(Function(Page) Page.Contains("Report")).Count(), [Is].EqualTo(2))
+        Assert.That(Rows.SelectMany(Function(Page) Page), [Is].EqualTo(Enumerable.Range(1, Count)))
+        Assert.That(DebtCollectionManager.DataTools.Record, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
     Public Sub ExportToTextWritesTheHeaderAndARowPerLine()
         AddSampleData()
         Dim Main = ShowMain("Acme", "Alice")
