@@ -28,16 +28,9 @@ Public Class PrintExportTests
         Next
         Report.Controls.Add(Grid)
         Report.Show()
-        ' Mono's renderer places printed text at a point per unit where lines take a hundredth of
-        ' an inch, so text below 72% of the page is lost; a bottom margin of three inches keeps the
-        ' report's text on the page.
-        Answer(Sub(PageSetup)
-                   Dim Bottom = PageSetup.Controls.Find("textbox_bottom", True).Single()
-                   Bottom.Text = CStr(CDbl(Bottom.Text) * 3)
-                   PageSetup.AcceptButton.PerformClick()
-               End Sub, Accept)
+        Answer(AddressOf WidenBottomMargin, Accept)
         Dim Pages = Printed(Sub() DebtCollectionManager.DataTools.PrintMe(Grid, "Report", True))
-        Dim Rows = Pages.Select(Function(Page) Regex.Matches(Page, "Row(\d+)").Cast(Of Match)().Select(Function(Found) CInt(Found.Groups(1).Value)).ToList()).ToList()
+        Dim Rows = RowNumbers(Pages)
         Assert.That(Rows.Where(Function(Page) Page.Count > 0).Count(), [Is].GreaterThan(1))
         Assert.That(Rows.SelectMany(Function(Page) Page), [Is].EqualTo(Enumerable.Range(1, 60)))
         Assert.That(Pages, Has.None.Contains("NewRowLine"))
@@ -54,9 +47,7 @@ Public Class PrintExportTests
         Report.Show()
         Dim Count As Integer
         Answer(Sub(PageSetup)
-                   Dim Bottom = PageSetup.Controls.Find("textbox_bottom", True).Single()
-                   Bottom.Text = CStr(CDbl(Bottom.Text) * 3)
-                   PageSetup.AcceptButton.PerformClick()
+                   WidenBottomMargin(PageSetup)
                    ' PrintPage ends a page once a row reaches the page height; the title, its 50 units and
                    ' the header row come first. Two pages of rows make the last row fill the second page.
                    With DebtCollectionManager.DataTools.PageSetupDialog1.PageSettings
@@ -68,7 +59,7 @@ Public Class PrintExportTests
                    Next
                End Sub, Accept)
         Dim Pages = Printed(Sub() DebtCollectionManager.DataTools.PrintMe(Grid, "Report", Grid.AllowUserToAddRows))
-        Dim Rows = Pages.Select(Function(Page) Regex.Matches(Page, "Row(\d+)").Cast(Of Match)().Select(Function(Found) CInt(Found.Groups(1).Value)).ToList()).ToList()
+        Dim Rows = RowNumbers(Pages)
         Assert.That(Pages.Where(Function(Page) Page.Contains("Report")).Count(), [Is].EqualTo(2))
         Assert.That(Rows.SelectMany(Function(Page) Page), [Is].EqualTo(Enumerable.Range(1, Count)))
         Assert.That(DebtCollectionManager.DataTools.Record, [Is].EqualTo(0))
@@ -134,6 +125,24 @@ Public Class PrintExportTests
             End Get
         End Property
     End Class
+
+    ''' <summary>
+    ''' Triples the bottom margin in Page Setup and accepts it. Mono's renderer places printed text at
+    ''' a point per unit where lines take a hundredth of an inch, so text below 72% of the page is
+    ''' lost; a bottom margin of three inches keeps the report's text on the page.
+    ''' </summary>
+    Private Sub WidenBottomMargin(ByVal PageSetup As Form)
+        Dim Bottom = PageSetup.Controls.Find("textbox_bottom", True).Single()
+        Bottom.Text = CStr(CDbl(Bottom.Text) * 3)
+        PageSetup.AcceptButton.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' The numbers of the rows "Row1", "Row2"... that each page shows, in order.
+    ''' </summary>
+    Private Function RowNumbers(ByVal Pages As String()) As List(Of List(Of Integer))
+        Return Pages.Select(Function(Page) Regex.Matches(Page, "Row(\d+)").Cast(Of Match)().Select(Function(Found) CInt(Found.Groups(1).Value)).ToList()).ToList()
+    End Function
 
     ''' <summary>
     ''' Runs Print and returns the text of each page of the PDF that the PDF queue makes of it.
