@@ -26,6 +26,7 @@ Module DataTools
                                                     )
     Grid = PassGrid 'Set the DataGridView
     Title = TitleText   'Set the Title text
+    Record = 0  'Start at the first row, even after a report that did not finish
     If RW Then
       oRW = 1  'Set total rows including RowHeader
     Else
@@ -105,6 +106,7 @@ Module DataTools
     Dim printFont As New Font(fnt.Name, fnt.Size + 4, FontStyle.Bold) 'Set a special font for the Report Title and Add 4 to the default size
 
     e.Graphics.DrawString(Title, printFont, Brushes.Black, Xmargin, Ymargin) 'use the Title for the report and set the start X & Y
+    printFont.Dispose()
     ' Moves the table down 50 units so the header row sits below the title.
     Ymargin += 50 'Fine tune the start of each row.
 
@@ -234,7 +236,8 @@ Module DataTools
     Next
     FileOut.WriteLine(line)  'Write out the Header Column Line 
     For Each myRow In Grid.Rows    'Next row record 
-      line = CStr(myRow.Cells(0).Value) 'Get the first cell
+      If myRow.IsNewRow Then Exit For 'The blank new-row line holds no record
+      line = "" & myRow.Cells(0).Value 'Get the first cell
       For idx = 1 To (Grid.Columns.Count - 1)   'Add the Delimiter and next record
         line = line + Delimiter & myRow.Cells(idx).Value
       Next
@@ -289,6 +292,7 @@ Module DataTools
     Next
 
     For Each row In Grid.Rows
+      If row.IsNewRow Then Exit For
       For col = 1 To Grid.Columns.Count
         xlSheet1.Cells(xrow, col) = row.Cells(col - 1).Value
       Next

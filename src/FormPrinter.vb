@@ -24,10 +24,10 @@ Module FormPrinter
 
 		Pic = New PictureBox()
 
-		' Alt+Print Screen copies the active window to the clipboard, replacing its contents;
-		' SendWait returns only after the keys are processed, so the bitmap is ready to read.
-		SendKeys.SendWait("%{PRTSC}")
-		Pic.Image = DirectCast(Clipboard.GetDataObject().GetData(DataFormats.Bitmap), Bitmap)
+		' The given form draws itself into a bitmap of its own size, whichever window is active,
+		' and the clipboard is left alone.
+		Pic.Image = New Bitmap(TheForm.Width, TheForm.Height)
+		TheForm.DrawToBitmap(DirectCast(Pic.Image, Bitmap), New Rectangle(0, 0, TheForm.Width, TheForm.Height))
 
 		PageSetupDialog1.PageSettings = PrintDocument1.DefaultPageSettings
 		PageSetupDialog1.AllowOrientation = True

@@ -51,24 +51,33 @@ Partial Public Class Main
         ' absent. Columns 2 to 18 follow the order UpdateAll reads them into the controls, so
         ' changing one side means changing the other.
         Row = DataSet.Customer.Rows.Find(Customer)
-        Row.Item(2) = CustomerName.Text
-        Row.Item(3) = Address1.Text
-        Row.Item(4) = Address2.Text
-        Row.Item(5) = City.Text
-        Row.Item(6) = State.Text
-        Row.Item(7) = Zip.Text
-        Row.Item(8) = Country.Text
-        Row.Item(9) = Contact.Text
-        Row.Item(10) = Group.Text
-        Row.Item(11) = CreditLimit.Text
-        Row.Item(12) = Hold.Text
-        Row.Item(13) = TermsCode.Text
-        Row.Item(14) = Phone.Text
-        Row.Item(15) = Fax.Text
-        Row.Item(16) = Email.Text
-        Row.Item(17) = Web.Text
-        Row.Item(18) = Status.Text
-        DataAdapterCustomer.Update(DataSet.Customer)
+        If Row Is Nothing Then
+            MsgBox("Please Select a Company")
+            Exit Sub
+        End If
+        Try
+            Row.Item(2) = CustomerName.Text
+            Row.Item(3) = Address1.Text
+            Row.Item(4) = Address2.Text
+            Row.Item(5) = City.Text
+            Row.Item(6) = State.Text
+            Row.Item(7) = Zip.Text
+            Row.Item(8) = Country.Text
+            Row.Item(9) = Contact.Text
+            Row.Item(10) = Group.Text
+            If CreditLimit.Text <> "" Then Row.Item(11) = CreditLimit.Text Else Row.Item(11) = DBNull.Value
+            Row.Item(12) = Hold.Text
+            Row.Item(13) = TermsCode.Text
+            Row.Item(14) = Phone.Text
+            Row.Item(15) = Fax.Text
+            Row.Item(16) = Email.Text
+            Row.Item(17) = Web.Text
+            If Status.Text <> "" Then Row.Item(18) = Status.Text Else Row.Item(18) = DBNull.Value
+            DataAdapterCustomer.Update(DataSet.Customer)
+        Catch
+            ' Text that does not convert to a number column lands here, as in AddCustomer.
+            MsgBox("Invalid or Missing Information")
+        End Try
     End Sub
 
     Private Sub ButtonSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSet.Click
@@ -192,22 +201,22 @@ Partial Public Class Main
 
             Dim Row2 As DataRow = DataSet.Customer.Rows.Find(Customer)
             CustomerName.Text = Row2.Item(2)
-            If Not IsDBNull(Row2.Item(3)) Then Address1.Text = Row2.Item(3)
-            If Not IsDBNull(Row2.Item(4)) Then Address2.Text = Row2.Item(4)
-            If Not IsDBNull(Row2.Item(5)) Then City.Text = Row2.Item(5)
-            If Not IsDBNull(Row2.Item(6)) Then State.Text = Row2.Item(6)
-            If Not IsDBNull(Row2.Item(7)) Then Zip.Text = Row2.Item(7)
-            If Not IsDBNull(Row2.Item(8)) Then Country.Text = Row2.Item(8)
-            If Not IsDBNull(Row2.Item(9)) Then Contact.Text = Row2.Item(9)
-            If Not IsDBNull(Row2.Item(10)) Then Group.Text = Row2.Item(10)
-            If Not IsDBNull(Row2.Item(11)) Then CreditLimit.Text = Row2.Item(11)
-            If Not IsDBNull(Row2.Item(12)) Then Hold.Text = Row2.Item(12)
-            If Not IsDBNull(Row2.Item(13)) Then TermsCode.Text = Row2.Item(13)
-            If Not IsDBNull(Row2.Item(14)) Then Phone.Text = Row2.Item(14)
-            If Not IsDBNull(Row2.Item(15)) Then Fax.Text = Row2.Item(15)
-            If Not IsDBNull(Row2.Item(16)) Then Email.Text = Row2.Item(16)
-            If Not IsDBNull(Row2.Item(17)) Then Web.Text = Row2.Item(17)
-            If Not IsDBNull(Row2.Item(18)) Then Status.Text = Row2.Item(18)
+            If Not IsDBNull(Row2.Item(3)) Then Address1.Text = Row2.Item(3) Else Address1.Text = ""
+            If Not IsDBNull(Row2.Item(4)) Then Address2.Text = Row2.Item(4) Else Address2.Text = ""
+            If Not IsDBNull(Row2.Item(5)) Then City.Text = Row2.Item(5) Else City.Text = ""
+            If Not IsDBNull(Row2.Item(6)) Then State.Text = Row2.Item(6) Else State.Text = ""
+            If Not IsDBNull(Row2.Item(7)) Then Zip.Text = Row2.Item(7) Else Zip.Text = ""
+            If Not IsDBNull(Row2.Item(8)) Then Country.Text = Row2.Item(8) Else Country.Text = ""
+            If Not IsDBNull(Row2.Item(9)) Then Contact.Text = Row2.Item(9) Else Contact.Text = ""
+            If Not IsDBNull(Row2.Item(10)) Then Group.Text = Row2.Item(10) Else Group.Text = ""
+            If Not IsDBNull(Row2.Item(11)) Then CreditLimit.Text = Row2.Item(11) Else CreditLimit.Text = ""
+            If Not IsDBNull(Row2.Item(12)) Then Hold.Text = Row2.Item(12) Else Hold.Text = ""
+            If Not IsDBNull(Row2.Item(13)) Then TermsCode.Text = Row2.Item(13) Else TermsCode.Text = ""
+            If Not IsDBNull(Row2.Item(14)) Then Phone.Text = Row2.Item(14) Else Phone.Text = ""
+            If Not IsDBNull(Row2.Item(15)) Then Fax.Text = Row2.Item(15) Else Fax.Text = ""
+            If Not IsDBNull(Row2.Item(16)) Then Email.Text = Row2.Item(16) Else Email.Text = ""
+            If Not IsDBNull(Row2.Item(17)) Then Web.Text = Row2.Item(17) Else Web.Text = ""
+            If Not IsDBNull(Row2.Item(18)) Then Status.Text = Row2.Item(18) Else Status.Text = ""
 
 
             Dim Past30 As Double = 0
@@ -229,7 +238,8 @@ Partial Public Class Main
                     ' The three checks are cumulative, not separate bands. An open invoice 95 days
                     ' old adds its amount to Past30, Past60 and Past90 and gets three
                     ' ActionRequired rows, while one 40 days old counts only in Past30. Exactly 30
-                    ' days does not count.
+                    ' days does not count. A row that the database already holds for the customer,
+                    ' the type and today is not added again.
                     If (DateDiff(currDate, Row3.Item(3))) > 30 Then
                         Past30 += Row3.Item(12)
                         Dim RowA As DataRow = DataSet.ActionRequired.NewRow
@@ -237,7 +247,7 @@ Partial Public Class Main
                         RowA(2) = "30 Days Past Due"
                         RowA(3) = currDate
                         RowA(4) = currTime
-                        DataSet.ActionRequired.Rows.Add(RowA)
+                        If DataSet.ActionRequired.Select("CustomerNum = " & RowA(1) & " AND Type = '" & RowA(2) & "' AND EntryDate = #" & currDate.ToString("yyyy-MM-dd") & "#", "", DataViewRowState.Unchanged).Length = 0 Then DataSet.ActionRequired.Rows.Add(RowA)
                     End If
 
                     If (DateDiff(currDate, Row3.Item(3))) > 60 Then
@@ -247,7 +257,7 @@ Partial Public Class Main
                         RowA(2) = "60 Days Past Due"
                         RowA(3) = currDate
                         RowA(4) = currTime
-                        DataSet.ActionRequired.Rows.Add(RowA)
+                        If DataSet.ActionRequired.Select("CustomerNum = " & RowA(1) & " AND Type = '" & RowA(2) & "' AND EntryDate = #" & currDate.ToString("yyyy-MM-dd") & "#", "", DataViewRowState.Unchanged).Length = 0 Then DataSet.ActionRequired.Rows.Add(RowA)
                     End If
 
                     If (DateDiff(currDate, Row3.Item(3))) > 90 Then
@@ -257,7 +267,7 @@ Partial Public Class Main
                         RowA(2) = "90 Days Past Due"
                         RowA(3) = currDate
                         RowA(4) = currTime
-                        DataSet.ActionRequired.Rows.Add(RowA)
+                        If DataSet.ActionRequired.Select("CustomerNum = " & RowA(1) & " AND Type = '" & RowA(2) & "' AND EntryDate = #" & currDate.ToString("yyyy-MM-dd") & "#", "", DataViewRowState.Unchanged).Length = 0 Then DataSet.ActionRequired.Rows.Add(RowA)
                     End If
                 End If
             Next

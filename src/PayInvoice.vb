@@ -17,12 +17,8 @@ Public Class PayInvoice
     End Sub
 
     Private Sub ButtonPay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPay.Click
+        Dim row As DataRow = Nothing
         Try
-            Dim row As DataRow
-            With Main.DataSet.Invoice.FindByInvoiceNum(CInt(Main.DataGridViewInvoice.SelectedCells(0).Value))
-                ' Set before the payment row is added, so a later failure leaves this flag set.
-                .Item(14) = "Yes"
-            End With
             'add to the database
             row = Main.DataSet.Payment.NewRow
             With row
@@ -34,8 +30,14 @@ Public Class PayInvoice
             End With
             Main.DataSet.Payment.Rows.Add(row)
             Main.DataAdapterPayment.Update(Main.DataSet.Payment)
+            With Main.DataSet.Invoice.FindByInvoiceNum(CInt(Main.DataGridViewInvoice.SelectedCells(0).Value))
+                ' Set once the payment is stored, so a failure leaves the invoice open.
+                .Item(14) = "Yes"
+            End With
             Me.Close()
         Catch
+            ' A payment that was not stored leaves the table, so trying again stores it once.
+            If row IsNot Nothing AndAlso row.RowState = DataRowState.Added Then Main.DataSet.Payment.Rows.Remove(row)
             MsgBox("Invalid Entry")
         End Try
     End Sub

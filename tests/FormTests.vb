@@ -92,6 +92,33 @@ Public Class FormTests
         Forms.PayInvoice.ButtonPay.PerformClick()
         Assert.That(Messages, [Is].EqualTo({"Invalid Entry"}))
         Assert.That(Execute("SELECT COUNT(*) FROM Payment"), [Is].EqualTo(1))
+        Assert.That(Main.DataSet.Invoice.FindByInvoiceNum(1).Paid, [Is].EqualTo("No"))
+        ' A payment that the database refuses leaves the invoice open, and paying again stores it once.
+        Forms.PayInvoice.Amount.Text = "100"
+        Execute("ALTER TABLE Payment RENAME TO Refused")
+        Answer()
+        Forms.PayInvoice.ButtonPay.PerformClick()
+        Assert.That(Messages, [Is].EqualTo({"Invalid Entry"}))
+        Assert.That(Main.DataSet.Invoice.FindByInvoiceNum(1).Paid, [Is].EqualTo("No"))
+        Execute("ALTER TABLE Refused RENAME TO Payment")
+        Forms.PayInvoice.ButtonPay.PerformClick()
+        Assert.That(Main.DataSet.Invoice.FindByInvoiceNum(1).Paid, [Is].EqualTo("Yes"))
+        Assert.That(Execute("SELECT COUNT(*) FROM Payment"), [Is].EqualTo(2))
+    End Sub
+
+    <Test>
+    Public Sub PayShowsAnInvoiceWithEmptyColumns()
+        AddSampleData()
+        Dim Main = ShowMain("Acme", "Alice")
+        Main.DataSet.Invoice(1).SetDueDateNull()
+        Main.DataSet.Invoice(0).SetCustomerNumNull()
+        Main.DataSet.Invoice(0).TermsCode = "Net 30"
+        For Each Row As Integer In {1, 0}
+            Main.DataGridViewInvoice.CurrentCell = Main.DataGridViewInvoice.Rows(Row).Cells(0)
+            Main.ToolStripButtonPay.PerformClick()
+            Assert.That(Forms.PayInvoice.DueDate.Text & "/" & Forms.PayInvoice.CustomerNum.Text, [Is].EqualTo(If(Row = 1, "/1", Today.AddDays(-40).ToShortDateString() & "/")))
+            Forms.PayInvoice.Close()
+        Next
     End Sub
 
     <Test>

@@ -41,6 +41,11 @@ Public Class MainTests
         Assert.That(Main.DataGridViewCallLog.Rows.Count, [Is].EqualTo(1))
         Assert.That({Main.Balance.Text, Main.Balance30.Text, Main.Balance60.Text, Main.Balance90.Text}, [Is].EqualTo({"150", "100", "0", "0"}))
         Assert.That(Main.DataSet.ActionRequired.Select("Type = '30 Days Past Due' AND CustomerNum = 1").Length, [Is].EqualTo(1))
+        ' A box whose column is empty for the next customer is cleared.
+        Execute("UPDATE Customer SET City = NULL WHERE Name = 'Ann'")
+        ShowMain("Acme", "Ann")
+        Assert.That(Main.CustomerName.Text, [Is].EqualTo("Ann"))
+        Assert.That(Main.City.Text, [Is].EqualTo(""))
     End Sub
 
     <Test>
@@ -57,6 +62,26 @@ Public Class MainTests
         Main.City.Text = "Capital City"
         Main.Button2Update.PerformClick()
         Assert.That(Execute("SELECT City FROM Customer WHERE CustomerNum = 1"), [Is].EqualTo("Capital City"))
+        ' An empty number box keeps the column empty.
+        Execute("UPDATE Customer SET CreditLimit = NULL WHERE Name = 'Ann'")
+        ShowMain("Acme", "Ann")
+        Main.City.Text = "Ogden"
+        Main.Button2Update.PerformClick()
+        Assert.That(Execute("SELECT City || '/' || ifnull(CreditLimit, 'none') FROM Customer WHERE Name = 'Ann'"), [Is].EqualTo("Ogden/none"))
+    End Sub
+
+    <Test>
+    Public Sub UpdateCustomerRefusesNoCustomerAndLettersInCreditLimit()
+        AddSampleData()
+        Dim Main = ShowMain("Acme")
+        Main.Button2Update.PerformClick()
+        Assert.That(Messages, [Is].EqualTo({"Please Select a Company"}))
+        ShowMain(Nothing, "Alice")
+        Answer()
+        Main.CreditLimit.Text = "lots"
+        Main.Button2Update.PerformClick()
+        Assert.That(Messages, [Is].EqualTo({"Invalid or Missing Information"}))
+        Assert.That(Execute("SELECT CreditLimit FROM Customer WHERE CustomerNum = 1"), [Is].EqualTo(1000))
     End Sub
 
     <Test>
@@ -129,6 +154,10 @@ Public Class MainTests
         Main.ButtonUpdate.PerformClick()
         Assert.That(Execute("SELECT Paid FROM Invoice WHERE InvoiceNum = 2"), [Is].EqualTo("No"))
         Assert.That(Execute("SELECT COUNT(*) FROM ActionRequired WHERE CustomerNum = 1"), [Is].EqualTo(6))
+        ' Saving and reloading again adds none of the same day's rows a second time.
+        Main.ButtonUpdate.PerformClick()
+        Assert.That(Execute("SELECT COUNT(*) FROM ActionRequired WHERE CustomerNum = 1"), [Is].EqualTo(6))
+        Assert.That(Main.DataSet.ActionRequired.Count, [Is].EqualTo(6))
     End Sub
 
     <Test>

@@ -73,6 +73,16 @@ Public Class PrintExportTests
         Answer(SaveAs(Path.GetFullPath("items.txt")))
         Main.ButtonExportText.PerformClick()
         Assert.That(File.ReadAllLines("items.txt"), [Is].EqualTo({"ItemNum,Description,Quantity,Cost,Price", "1,Widget,3,2,5"}))
+        ' A database null in the first column is written as an empty value.
+        Dim Table As New DataTable
+        Table.Columns.Add("Caller")
+        Table.Columns.Add("Remarks")
+        Table.Rows.Add(DBNull.Value, "Left a message")
+        Dim Grid As New DataGridView With {.DataSource = Table, .AllowUserToAddRows = False}
+        Main.Items.Controls.Add(Grid)
+        Answer(SaveAs(Path.GetFullPath("calls.txt")))
+        DebtCollectionManager.DataTools.ExportToText(Grid, ","c)
+        Assert.That(File.ReadAllLines("calls.txt"), [Is].EqualTo({"Caller,Remarks", ",Left a message"}))
     End Sub
 
     <Test>
@@ -100,17 +110,21 @@ Public Class PrintExportTests
     End Sub
 
     <Test>
-    Public Sub InvoicePrintRunsPrintFormThroughItsDialogs()
-        ' Alt+Print Screen puts no picture on the clipboard here, so with anything else on it the
-        ' form's picture is missing when the page prints and PrintForm ends in its own error path.
+    Public Sub InvoicePrintPrintsTheInvoiceForm()
         AddSampleData()
         Dim Main = ShowMain("Acme", "Alice")
         Main.DataGridViewInvoice.CurrentCell = Main.DataGridViewInvoice.Rows(1).Cells(0)
         Main.ToolStripButtonView.PerformClick()
+        ' The form printed is the invoice, not the active window, and the clipboard keeps its text.
+        Main.Activate()
         Clipboard.SetText("Invoice")
         Answer(Accept, Accept)
-        Forms.Invoice.ButtonPrint.PerformClick()
-        Assert.That(Messages.Single(), Does.StartWith("System.ArgumentNullException"))
+        Dim Pdf = PrintedPdf(Sub() Forms.Invoice.ButtonPrint.PerformClick())
+        Assert.That(Messages, [Is].Empty)
+        Assert.That(Clipboard.GetText(), [Is].EqualTo("Invoice"))
+        Using Images = Process.Start(New ProcessStartInfo("pdfimages", "-list """ & Pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Assert.That(Images.StandardOutput.ReadToEnd(), Does.Match("image +" & Forms.Invoice.Width & " +" & Forms.Invoice.Height & " "))
+        End Using
     End Sub
 
     ''' <summary>
@@ -148,6 +162,15 @@ Public Class PrintExportTests
     ''' Runs Print and returns the text of each page of the PDF that the PDF queue makes of it.
     ''' </summary>
     Private Function Printed(ByVal Print As Action) As String()
+        Using Reader = Process.Start(New ProcessStartInfo("pdftotext", """" & PrintedPdf(Print) & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return Reader.StandardOutput.ReadToEnd().Split(ChrW(12))
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Runs Print and returns the path of the PDF that the PDF queue makes of it.
+    ''' </summary>
+    Private Function PrintedPdf(ByVal Print As Action) As String
         Dim Folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim Before = If(Directory.Exists(Folder), Directory.GetFiles(Folder), New String() {})
         Print()
@@ -159,8 +182,6 @@ Public Class PrintExportTests
         Loop
         Assert.That(Pdf, [Is].Not.Null, "no PDF from the PDF queue")
         WaitForFile(Pdf)
-        Using Reader = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Return Reader.StandardOutput.ReadToEnd().Split(ChrW(12))
-        End Using
+        Return Pdf
     End Function
 End Class
