@@ -95,14 +95,14 @@ Partial Public Class Main
         DataAdapterCustomer.Fill(DataSet.Customer)
     End Sub
 
-    Private Sub ButtonUpdate_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdate.Click
+    Private Sub ButtonUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdate.Click
         ' Saving comes before the reload because UpdateAll clears and refills the tables, which
         ' would drop unsaved edits.
         UpdateDatabase()
         UpdateAll()
     End Sub
 
-    Private Sub ButtonUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSelect.Click
+    Private Sub ButtonSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSelect.Click
         UpdateAll()
     End Sub
 
@@ -224,7 +224,7 @@ Partial Public Class Main
             Dim Past90 As Double = 0
             Dim PastBalance As Double = 0
             ' currDate is today with no time part, so DateDiff counts days from midnight.
-            Dim currDate As Date = My.Computer.Clock.LocalTime.Date.ToShortDateString
+            Dim currDate As Date = My.Computer.Clock.LocalTime.Date
             ' Hours and minutes are not zero-padded, so 9:05 is stored as "9:5".
             Dim currTime As String = My.Computer.Clock.LocalTime.TimeOfDay.Hours & ":" & My.Computer.Clock.LocalTime.TimeOfDay.Minutes
             For Each Row3 As DataRow In DataSet.Invoice.Rows
@@ -243,7 +243,7 @@ Partial Public Class Main
                     If (DateDiff(currDate, Row3.Item(3))) > 30 Then
                         Past30 += Row3.Item(12)
                         Dim RowA As DataRow = DataSet.ActionRequired.NewRow
-                        RowA(1) = CInt(Row3.Item(1))
+                        RowA(1) = Row3.Item(1)
                         RowA(2) = "30 Days Past Due"
                         RowA(3) = currDate
                         RowA(4) = currTime
@@ -253,7 +253,7 @@ Partial Public Class Main
                     If (DateDiff(currDate, Row3.Item(3))) > 60 Then
                         Past60 += Row3.Item(12)
                         Dim RowA As DataRow = DataSet.ActionRequired.NewRow
-                        RowA(1) = CInt(Row3.Item(1))
+                        RowA(1) = Row3.Item(1)
                         RowA(2) = "60 Days Past Due"
                         RowA(3) = currDate
                         RowA(4) = currTime
@@ -263,7 +263,7 @@ Partial Public Class Main
                     If (DateDiff(currDate, Row3.Item(3))) > 90 Then
                         Past90 += Row3.Item(12)
                         Dim RowA As DataRow = DataSet.ActionRequired.NewRow
-                        RowA(1) = CInt(Row3.Item(1))
+                        RowA(1) = Row3.Item(1)
                         RowA(2) = "90 Days Past Due"
                         RowA(3) = currDate
                         RowA(4) = currTime
