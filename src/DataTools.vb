@@ -73,8 +73,8 @@ Module DataTools
 
 
   Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-    Dim i, j, iRow As Integer
-    Dim ColTwipY, ColTwipX, HdrTwipY As Integer
+    Dim i, j, iCol As Integer
+    Dim ColTwipY, FirstColTwipY, HdrTwipY As Integer
     Dim xPos As Double
     Dim iTotalWidth As Integer
     Dim fnt As Font = Grid.Font   'Use the DGV font for the report
@@ -122,12 +122,12 @@ Module DataTools
     'Draw the header lines
     e.Graphics.DrawLine(Pens.Black, Xmargin, Ymargin, Xmargin + iTotalWidth, Ymargin)
     ' Holds the top of the table, where the vertical column lines start.
-    ColTwipX = Ymargin  'Keep the top of the table for the column lines
+    FirstColTwipY = Ymargin  'Keep the top of the table for the column lines
     'Draw the second begin Lines
     Ymargin = Ymargin + ColTwipY
     e.Graphics.DrawLine(Pens.Black, Xmargin, Ymargin, Xmargin + iTotalWidth, Ymargin)
 
-    Dim ColForY As Object
+    Dim CellX As Object
 
     ' A page break exits before Record is advanced, so each later page first steps past the row
     ' that ended the last page.
@@ -139,13 +139,13 @@ Module DataTools
       ' The row comes from Record, not from the loop variable, so each page goes on from where the
       ' last one stopped. The loop only limits how many rows one page can take.
       myRow = Grid.Rows(CInt(Record))
-      ColForY = Xmargin  'Move to the left most column to print the column data
-      For iRow = 0 To (Grid.Columns.Count - 1)
-        If Not IsDBNull(myRow.Cells(iRow).Value) Then
-          e.Graphics.DrawString(CStr(myRow.Cells(iRow).Value), fnt, _
-                            Brushes.Black, ColForY, Ymargin + HdrTwipY)
+      CellX = Xmargin  'Move to the left most column to print the column data
+      For iCol = 0 To (Grid.Columns.Count - 1)
+        If Not IsDBNull(myRow.Cells(iCol).Value) Then
+          e.Graphics.DrawString(CStr(myRow.Cells(iCol).Value), fnt, _
+                            Brushes.Black, CellX, Ymargin + HdrTwipY)
         End If
-        ColForY += (Grid.Columns(iRow).Width * 1.2) 'Adjust column start
+        CellX += (Grid.Columns(iCol).Width * 1.2) 'Adjust column start
       Next
 
       'Print the columns line
@@ -156,16 +156,16 @@ Module DataTools
       If Ymargin >= pageHeight AndAlso Record < Grid.Rows.Count - (1 + oRW) Then
         'Now print the Page Break columns
         Dim LastColTwipY As Integer
-        Dim ColNo As Integer
+        Dim ColLineX As Integer
         LastColTwipY = Ymargin
         'Draw the left line
-        e.Graphics.DrawLine(Pens.Black, Xmargin, ColTwipX, Xmargin, LastColTwipY)
+        e.Graphics.DrawLine(Pens.Black, Xmargin, FirstColTwipY, Xmargin, LastColTwipY)
         'Set the Left to Right Start
-        ColNo = Xmargin
+        ColLineX = Xmargin
         'Draw the columns
         For j = 0 To (Grid.Columns.Count - 1)
-          ColNo += (Grid.Columns(j).Width * 1.2)
-          e.Graphics.DrawLine(Pens.Black, ColNo, ColTwipX, ColNo, LastColTwipY)
+          ColLineX += (Grid.Columns(j).Width * 1.2)
+          e.Graphics.DrawLine(Pens.Black, ColLineX, FirstColTwipY, ColLineX, LastColTwipY)
         Next
         'Draw the bottom footer line
         e.Graphics.DrawLine(Pens.Black, Xmargin, LastColTwipY, Xmargin + iTotalWidth, LastColTwipY)
@@ -184,16 +184,16 @@ Module DataTools
 
         'Now set the page break Columns
         Dim LastColTwipY As Integer
-        Dim ColNo As Integer
+        Dim ColLineX As Integer
         LastColTwipY = Ymargin
         'Draw the left line
-        e.Graphics.DrawLine(Pens.Black, Xmargin, ColTwipX, Xmargin, LastColTwipY)
+        e.Graphics.DrawLine(Pens.Black, Xmargin, FirstColTwipY, Xmargin, LastColTwipY)
         'Set the Left to Right Start
-        ColNo = Xmargin
+        ColLineX = Xmargin
         'Draw the columns
         For j = 0 To (Grid.Columns.Count - 1)
-          ColNo += (Grid.Columns(j).Width * 1.2)
-          e.Graphics.DrawLine(Pens.Black, ColNo, ColTwipX, ColNo, LastColTwipY)
+          ColLineX += (Grid.Columns(j).Width * 1.2)
+          e.Graphics.DrawLine(Pens.Black, ColLineX, FirstColTwipY, ColLineX, LastColTwipY)
         Next
 
         ' Record is reset so the next PrintMe starts again at the first row.
@@ -215,17 +215,17 @@ Module DataTools
     Dim fileName As String = ""
     Dim line As String = ""
     Dim FileOut As StreamWriter
-    Dim foo As New SaveFileDialog
+    Dim SaveDialog As New SaveFileDialog
     Dim myRow As DataGridViewRow
 
-    foo.AddExtension = True
-    foo.Filter = "Text|*.txt"
-    foo.DefaultExt = ".txt"
+    SaveDialog.AddExtension = True
+    SaveDialog.Filter = "Text|*.txt"
+    SaveDialog.DefaultExt = ".txt"
 
-    If foo.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+    If SaveDialog.ShowDialog = Windows.Forms.DialogResult.Cancel Then
       Exit Sub
     End If
-    fileName = foo.FileName
+    fileName = SaveDialog.FileName
     ' Encoding.Unicode writes UTF-16 text with a byte order mark.
     FileOut = New System.IO.StreamWriter(fileName, False, System.Text.Encoding.Unicode)
     ' The header line reads column 0, so the grid needs at least one column.
@@ -245,7 +245,7 @@ Module DataTools
     Next
     FileOut.Close()
     FileOut.Dispose()
-    foo.Dispose()
+    SaveDialog.Dispose()
   End Sub
 
   Sub ExportToExcel(ByVal Grid As DataGridView)
@@ -253,18 +253,18 @@ Module DataTools
     Dim xlApp As Object
     Dim xlBook As Object
     Dim xlSheet1, xlSheet2, xlSheet3 As Object
-    Dim foo As New SaveFileDialog
+    Dim SaveDialog As New SaveFileDialog
     Dim col, xrow As Integer
     Dim fileName As String = ""
 
-    foo.AddExtension = True
-    foo.Filter = "Excel|*.xls"
-    foo.DefaultExt = ".xls"
+    SaveDialog.AddExtension = True
+    SaveDialog.Filter = "Excel|*.xls"
+    SaveDialog.DefaultExt = ".xls"
 
-    If foo.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+    If SaveDialog.ShowDialog = Windows.Forms.DialogResult.Cancel Then
       Exit Sub
     End If
-    fileName = foo.FileName
+    fileName = SaveDialog.FileName
     'Create an Instance of Excel
     xlApp = CreateObject("Excel.Application")
     xlBook = xlApp.Workbooks.Add()  'Create a new Workbook
